@@ -1,3 +1,4 @@
+Imports System.IO
 Imports System.Reflection
 
 Public Class StartTests
@@ -17,6 +18,13 @@ Public Class StartTests
         Assert.False(form.Controls("setu").Visible)
         Assert.False(form.Controls("pl").Visible)
         form.Close()
+    End Sub
+
+    ' The 読んでね label opens this file from cwar.exe's folder.
+    <Fact>
+    Public Sub ReadMeLiesBesideCwarExe()
+        Dim folder As String = Path.GetDirectoryName(GetType(Global.cwar.cwar).Assembly.Location)
+        Assert.Contains("Level1", File.ReadAllText(Path.Combine(folder, "読んでね.txt")))
     End Sub
 
 End Class
