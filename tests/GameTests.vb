@@ -65,35 +65,19 @@ Public Class GameTests
     End Sub
 
     <Fact>
-    Public Sub Level2HasAStrongerHand()
+    Public Sub WonLevelsOpenStrongerHandsUpToTheEnding()
         Dim form As Form = NewGame()
         WinLevel(form)
         Click(form.Controls("le2"))
         Assert.Equal(Color.MidnightBlue, form.BackColor)
         Assert.Equal(13, Val(form.Controls("c9").Tag))
-        form.Close()
-    End Sub
 
-    <Fact>
-    Public Sub Level3HasTheStrongestHand()
-        Dim form As Form = NewGame()
-        WinLevel(form)
-        Click(form.Controls("le2"))
         WinLevel(form)
         Click(form.Controls("le3"))
         Assert.Same(form.Controls("kari").BackgroundImage, form.BackgroundImage)
         Assert.Equal(12, Val(form.Controls("c8").Tag))
         Assert.Equal(13, Val(form.Controls("c9").Tag))
-        form.Close()
-    End Sub
 
-    <Fact>
-    Public Sub WinningLevel3ShowsTheEnding()
-        Dim form As Form = NewGame()
-        WinLevel(form)
-        Click(form.Controls("le2"))
-        WinLevel(form)
-        Click(form.Controls("le3"))
         WinLevel(form)
         Assert.True(form.Controls("ariga").Visible)
         Assert.True(form.Controls("cwin").Visible)
