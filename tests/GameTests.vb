@@ -65,15 +65,17 @@ Public Class GameTests
     End Sub
 
     <Fact>
-    Public Sub WonLevelsOpenStrongerHandsUpToTheEnding()
+    Public Sub WonLevelsOpenStrongerHandsAndLostOnesAreOfferedAgainUpToTheEnding()
         Dim form As Form = NewGame()
         WinLevel(form)
         Click(form.Controls("le2"))
+        LoseAndPlayAgain(form, "le2")
         Assert.Equal(Color.MidnightBlue, form.BackColor)
         Assert.Equal(13, Val(form.Controls("c9").Tag))
 
         WinLevel(form)
         Click(form.Controls("le3"))
+        LoseAndPlayAgain(form, "le3")
         Assert.Same(form.Controls("kari").BackgroundImage, form.BackgroundImage)
         Assert.Equal(12, Val(form.Controls("c8").Tag))
         Assert.Equal(13, Val(form.Controls("c9").Tag))
@@ -86,6 +88,18 @@ Public Class GameTests
             Assert.False(form.Controls(hidden).Visible, hidden)
         Next
         form.Close()
+    End Sub
+
+    ''' <summary>Loses the level being played; only its own label is offered again, and it is clicked.</summary>
+    Private Sub LoseAndPlayAgain(ByVal form As Form, ByVal level As String)
+        form.Controls("cu").Text = "8"
+        form.Controls("ten2").Text = "1"
+        PlayRound(form, 5, 5)
+        Assert.True(form.Controls("cwin").Visible)
+        For Each label As String In {"le1", "le2", "le3"}
+            Assert.Equal(label = level, form.Controls(label).Visible AndAlso form.Controls(label).Enabled)
+        Next
+        Click(form.Controls(level))
     End Sub
 
 End Class
