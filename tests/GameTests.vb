@@ -53,10 +53,7 @@ Public Class GameTests
     <InlineData("3", "5", "cwin", "le1")>
     Public Sub NinthRoundEndsTheGame(ByVal playerScore As String, ByVal cpuScore As String, ByVal shown As String, ByVal nextLevel As String)
         Dim form As Form = NewGame()
-        form.Controls("cu").Text = "8"
-        form.Controls("ten1").Text = playerScore
-        form.Controls("ten2").Text = cpuScore
-        PlayRound(form, 5, 5)
+        EndLevel(form, playerScore, cpuScore)
         Assert.True(form.Controls(shown).Visible)
         Assert.True(form.Controls(nextLevel).Visible AndAlso form.Controls(nextLevel).Enabled)
         Assert.True(form.Controls("LinkLabel1").Visible)
@@ -67,20 +64,20 @@ Public Class GameTests
     <Fact>
     Public Sub WonLevelsOpenStrongerHandsAndLostOnesAreOfferedAgainUpToTheEnding()
         Dim form As Form = NewGame()
-        WinLevel(form)
+        EndLevel(form, "1", "0")
         Click(form.Controls("le2"))
         LoseAndPlayAgain(form, "le2")
         Assert.Equal(Color.MidnightBlue, form.BackColor)
         Assert.Equal(13, Val(form.Controls("c9").Tag))
 
-        WinLevel(form)
+        EndLevel(form, "1", "0")
         Click(form.Controls("le3"))
         LoseAndPlayAgain(form, "le3")
         Assert.Same(form.Controls("kari").BackgroundImage, form.BackgroundImage)
         Assert.Equal(12, Val(form.Controls("c8").Tag))
         Assert.Equal(13, Val(form.Controls("c9").Tag))
 
-        WinLevel(form)
+        EndLevel(form, "1", "0")
         Assert.True(form.Controls("ariga").Visible)
         Assert.True(form.Controls("cwin").Visible)
         Assert.Equal("プレイ押してくれて", form.Controls("cwin").Text)
@@ -92,9 +89,7 @@ Public Class GameTests
 
     ''' <summary>Loses the level being played; only its own label is offered again, and it is clicked.</summary>
     Private Sub LoseAndPlayAgain(ByVal form As Form, ByVal level As String)
-        form.Controls("cu").Text = "8"
-        form.Controls("ten2").Text = "1"
-        PlayRound(form, 5, 5)
+        EndLevel(form, "0", "1")
         Assert.True(form.Controls("cwin").Visible)
         For Each label As String In {"le1", "le2", "le3"}
             Assert.Equal(label = level, form.Controls(label).Visible AndAlso form.Controls(label).Enabled)

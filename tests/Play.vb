@@ -39,11 +39,11 @@ Public Module Play
         WaitUntil(Function() form.Controls("cu").Text <> round)
     End Sub
 
-    ''' <summary>Ends the level being played with a win: eight rounds counted, the player ahead, then a tie.</summary>
-    Public Sub WinLevel(ByVal form As Form)
+    ''' <summary>Ends the level being played: eight rounds counted with these scores, then a tie.</summary>
+    Public Sub EndLevel(ByVal form As Form, ByVal playerScore As String, ByVal cpuScore As String)
         form.Controls("cu").Text = "8"
-        form.Controls("ten1").Text = "1"
-        form.Controls("ten2").Text = "0"
+        form.Controls("ten1").Text = playerScore
+        form.Controls("ten2").Text = cpuScore
         PlayRound(form, 5, 5)
     End Sub
 

@@ -45,7 +45,7 @@ Public Class ResetTests
     ''' <summary>The game run above: a level ended, then Reset clicked.</summary>
     Public Shared Sub Main()
         Dim form As Form = NewGame()
-        WinLevel(form)
+        EndLevel(form, "1", "0")
         Click(form.Controls("re"))
         Assert.True(form.IsDisposed)
     End Sub
