@@ -6,8 +6,6 @@
 Public Class cwar
     Inherits System.Windows.Forms.Form
 
-    Dim a As Integer
-
     ''' <summary>
     ''' mciSendStringA is the ANSI entry point, so commands and paths are passed as ANSI strings.
     ''' The calls below pass no return buffer (length 0) and no callback window.
@@ -372,9 +370,7 @@ Public Class cwar
     Private Sub sen2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sen2.Tick
         Dim i As Integer
         Randomize()
-        a = Int(Rnd() * 9) + 1
-
-        i = a
+        i = Int(Rnd() * 9) + 1
         ' Played CPU cards have Tag 0, so this redraws until it lands on an unplayed one. It can
         ' only end while some of c1..c9 still has a nonzero Tag. Nine rounds use exactly nine
         ' cards, and tened calls en after the ninth, so this runs at most nine times per level.
